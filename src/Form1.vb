@@ -26,7 +26,7 @@ Public Class Form1
             Exit Sub
         End If
 
-        Label5.Text = (CType(ListBox1.SelectedItem, String))
+        Label5.Text = CType(ListBox1.SelectedItem, String)
 
         ' Each branch reparses Label5.Text with CDbl. Every list item is a plain integer string,
         ' so choosing "227" gives 227.0, fails every earlier test and stops at the 227 branch. A
